@@ -129,8 +129,8 @@ Public Class CalculationResultForm
         lblTeimenTeiko.Text = "[kN]"
         lblSuiheiNijyu.Text = "[kN]"
         '引揚力
-        lblConWholeWeight.Text = String.Format("{0:####0.000}", tb.Rows(0).Item("Wc")) 'コンクリートブロック総重量 Wc
-        lblTsuchiAboveWeight.Text = String.Format("{0:####0.000}", tb.Rows(0).Item("We")) 'コンクリートブロック上面の土の総重量 We
+        lblConWholeWeight.Text = String.Format("{0:####0.000}", tb.Rows(1).Item("Wc")) 'コンクリートブロック総重量 Wc
+        lblTsuchiAboveWeight.Text = String.Format("{0:####0.000}", tb.Rows(1).Item("We")) 'コンクリートブロック上面の土の総重量 We
         lblConSyuteikou.Text = String.Format("{0:####0.00}", tb.Rows(1).Item("R1")) 'コンクリートブロックの周面抵抗 R1
         lblSuityokuInyou.Text = String.Format("{0:####0.00}", tb.Rows(1).Item("Tsinθ")) 'Tsinθ
         lblInHasseiAnzen.Text = String.Format("{0:####0.00}", tb.Rows(1).Item("発生安全率")) '発生安全率

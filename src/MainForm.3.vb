@@ -410,7 +410,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         flag = True
         Me.Icon = My.Resources.icon
         Dim my1 = My.Settings

@@ -86,7 +86,7 @@ Partial Public Class MainForm
     Const MAXLINE As Integer = 10
 
     '入力エリアの配列と入力行数
-    Dim line() As String
+    Dim line(MAXLINE) As String
     Dim lineCnt As Integer
 
     '単数一般式==================================================================
