@@ -33,7 +33,7 @@ Friend Module Ui
         Start()
         Dim failure As Exception = Nothing
         Dim queue As New Queue(Of Action(Of Form))(answers)
-        invoker.Invoke(Sub()
+        Dim done As IAsyncResult = invoker.BeginInvoke(New Action(Sub()
                            Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
                            Dim timer As New Windows.Forms.Timer With {.Interval = 100}
                            AddHandler timer.Tick,
@@ -66,7 +66,8 @@ Friend Module Ui
                            Finally
                                timer.Dispose()
                            End Try
-                       End Sub)
+                       End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("the UI did not come back within a minute")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         If queue.Count > 0 Then Throw New Exception(queue.Count & " expected window(s) did not open")
     End Sub
