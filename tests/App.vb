@@ -3,14 +3,21 @@ Imports ConcreteBlock
 ''' <summary>The program's windows as the program joins them: MainForm's default instance.</summary>
 Friend Module App
 
-    ''' <summary>Opens the main window anew (the default instance), as the program's start does.</summary>
-    Public Function OpenMain() As MainForm
-        Dim main As MainForm = Nothing
+    ''' <summary>Closes the main window left by an earlier test (its auto-save may write the settings).</summary>
+    Public Sub CloseMain()
         Ui.Run(Sub()
                    Dim forms = Global.ConcreteBlock.My.MyProject.Forms
                    If forms.MainForm IsNot Nothing Then forms.MainForm.Close()
                    forms.MainForm = Nothing
-                   main = forms.MainForm
+               End Sub)
+    End Sub
+
+    ''' <summary>Opens the main window anew (the default instance), as the program's start does.</summary>
+    Public Function OpenMain() As MainForm
+        Dim main As MainForm = Nothing
+        CloseMain()
+        Ui.Run(Sub()
+                   main = Global.ConcreteBlock.My.MyProject.Forms.MainForm
                    main.Show()
                    main.Activate()
                End Sub)
@@ -38,6 +45,14 @@ Friend Module App
             Return Global.ConcreteBlock.My.MySettings.Default
         End Get
     End Property
+
+    ''' <summary>Puts the settings at their defaults (kgf, 参考値連動 on, no auto-save), kN if asked.</summary>
+    Public Sub DefaultSettings(Optional ByVal kN As Boolean = False)
+        CloseMain()
+        Settings.tsmTaniTrans = kN
+        Settings.SankouchiRendou = True
+        Settings.AutoSave = False
+    End Sub
 
     ''' <summary>Inputs of a case whose both verdicts are OK, in kgf (h2 = h1 - t).</summary>
     Public ReadOnly GoodKgf As New Dictionary(Of String, String) From {

@@ -18,7 +18,7 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub Calculate_ShowsBothFactorsAndVerdictsInKgf()
-        Settings.Reset()
+        DefaultSettings()
         Dim main = OpenMain()
         Calculate(main, GoodKgf, Result(Sub(r)
                                             Assert.Equal({"0.690", "1.120", "0.400", "0.710", "3.11"}, {r.lblConWholeWeight.Text, r.lblTsuchiAboveWeight.Text, r.lblConSyuteikou.Text, r.lblSuityokuInyou.Text, r.lblInHasseiAnzen.Text})
@@ -32,8 +32,7 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub Calculate_InKn_ShowsTheKnRow()
-        Settings.Reset()
-        Settings.tsmTaniTrans = True
+        DefaultSettings(kN:=True)
         Dim main = OpenMain()
         Dim inputs = With_(GoodKgf, "txtTsuchinenM", "9.81", "txtTsuchinenG", "9.81", "txtSenAddWeight", "9.81")
         Calculate(main, inputs, Result(Sub(r)
@@ -42,12 +41,11 @@ Public Class CalculationTests
                                            Assert.Equal({"6.767", "10.980", "3.92", "6.94", "3.12"}, {r.lblConWholeWeight.Text, r.lblTsuchiAboveWeight.Text, r.lblConSyuteikou.Text, r.lblSuityokuInyou.Text, r.lblInHasseiAnzen.Text})
                                            Assert.Equal({"OK", "OK"}, {r.lblInyouHandan.Text, r.lblSyuheiHandan.Text})
                                        End Sub))
-        Settings.Reset()
     End Sub
 
     <Fact>
     Public Sub Calculate_ANotOkFactorIsRedAndHidesPrint()
-        Settings.Reset()
+        DefaultSettings()
         Dim main = OpenMain()
         Calculate(main, With_(GoodKgf, "txtAnzen1", "5.0"), Result(Sub(r)
                                                                         Assert.Equal({"NOT OK", "<", "OK"}, {r.lblInyouHandan.Text, r.lblInFugou.Text, r.lblSyuheiHandan.Text})
@@ -67,7 +65,7 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub Calculate_ATsinThetaThatRoundsToZeroGivesTheDivisionMessage()
-        Settings.Reset()
+        DefaultSettings()
         Dim main = OpenMain()
         Calculate(main, With_(GoodKgf, "txtSenAddWeight", "100", "txtSenKaku", "1"), Says("0除算"))
         Assert.Equal(0, tb.Columns.Count)
@@ -77,7 +75,7 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub ResultWindow_RadioButtonsSwitchTheShownUnit()
-        Settings.Reset()
+        DefaultSettings()
         Dim main = OpenMain()
         Calculate(main, GoodKgf, Result(Sub(r)
                                             r.rdoKn.PerformClick()

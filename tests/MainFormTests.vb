@@ -9,6 +9,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub Start_TakesUnitAndMenuChecksFromSettings()
         For Each kN As Boolean In {True, False}
+            CloseMain()
             Settings.tsmTaniTrans = kN
             Settings.SankouchiRendou = Not kN
             Settings.AutoSave = kN
@@ -27,12 +28,11 @@ Public Class MainFormTests
                        Assert.Equal("", soil.Items(0))
                    End Sub)
         Next
-        Settings.Reset()
     End Sub
 
     <Fact>
     Public Sub FocusingAField_ShowsItsGuidanceAndMarksItsLabel()
-        Settings.Reset()
+        DefaultSettings()
         Dim main = OpenMain()
         Ui.Run(Sub()
                    Dim message = Ui.Find(Of RichTextBox)(main, "rtxtMessage")
@@ -73,7 +73,7 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub LeavingAField_RefusesBadInputAndFormatsGoodInput()
-        Settings.Reset()
+        DefaultSettings()
         Dim main = OpenMain()
         Enter(main, "txtB1Sunpou", "1.2.3", Says("数値"))
         Assert.Equal("txtB1Sunpou", Ui.Get(Function() main.ActiveControl.Name))
@@ -104,8 +104,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub ChoosingASoil_FillsItsReferenceValuesInTheUnit()
         For Each kN As Boolean In {False, True}
-            Settings.Reset()
-            Settings.tsmTaniTrans = kN
+            DefaultSettings(kN)
             Dim main = OpenMain()
             Ui.Run(Sub()
                        Dim soil = Ui.Find(Of ComboBox)(main, "cmbTsutiSyurui")
@@ -118,7 +117,6 @@ Public Class MainFormTests
                        Assert.Equal("1.600", Box(main, "txtTsuWeight").Text)
                    End Sub)
         Next
-        Settings.Reset()
     End Sub
 
 End Class

@@ -13,7 +13,7 @@ Public Class ReportTests
     ''' and each window is closed when its answer is done.
     ''' </summary>
     Private Shared Sub Preview(ByVal kN As Boolean, ByVal inspect As Action(Of ActRptForm), ByVal ParamArray more() As Action(Of Form))
-        Settings.Reset()
+        DefaultSettings()
         Dim answers As New List(Of Action(Of Form)) From {
             Sub(r)
                 Dim result = DirectCast(r, CalculationResultForm)
@@ -79,7 +79,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub Report_CountsItsPagesInTheProgressWindow()
-        Settings.Reset()
+        DefaultSettings()
         Dim seen As New List(Of String)
         Calculate(OpenMain(), GoodKgf, Sub(r)
                                            Dim rpt As New ActiveRptResult
@@ -93,7 +93,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub Print_CancelInTheNoteDialogShowsNoPreview()
-        Settings.Reset()
+        DefaultSettings()
         Calculate(OpenMain(), GoodKgf,
                   Sub(r)
                       DirectCast(r, CalculationResultForm).btnPrint.PerformClick()
