@@ -1,12 +1,17 @@
 Partial Public Class MainForm
 
+    ''' <summary>Every input field, in the window's tab order.</summary>
+    Private Function InputBoxes() As TextBox()
+        Return New TextBox() {txtTsuchinenM, txtTsuchinenG, txtTsuMkaku, txtTsuWeight, txtConTaniWeight,
+                              txtB1Sunpou, txtB2Sunpou, txtTSunpou, txtH1Sunpou, txtH2Sunpou, txtSenAddWeight, txtSenKaku, txtAnzen1, txtAnzen2}
+    End Function
+
     ''' <summary>
-    ''' Before a calculation: the first empty input in the window's tab order is named in a message
+    ''' Before a calculation: the first empty input is named in a message
     ''' (its Tag holds the name), gets the focus, and False comes back.
     ''' </summary>
     Private Function CheckTextNULL() As Boolean
-        For Each box As TextBox In New TextBox() {txtTsuchinenM, txtTsuchinenG, txtTsuMkaku, txtTsuWeight, txtConTaniWeight,
-                                                  txtB1Sunpou, txtB2Sunpou, txtTSunpou, txtH1Sunpou, txtH2Sunpou, txtSenAddWeight, txtSenKaku, txtAnzen1, txtAnzen2}
+        For Each box As TextBox In InputBoxes()
             If box.Text = "" Then
                 MsgBox(box.Tag & " を入力して下さい。", MsgBoxStyle.Exclamation, "入力エラー")
                 box.Focus()

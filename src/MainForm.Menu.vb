@@ -90,8 +90,7 @@ Partial Public Class MainForm
 
 #Region "編集"
     Private Sub tsmAllInputClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAllInputClear.Click
-        For Each box As TextBox In New TextBox() {txtTsuchinenM, txtTsuchinenG, txtTsuMkaku, txtTsuWeight, txtConTaniWeight,
-                                                  txtB1Sunpou, txtB2Sunpou, txtTSunpou, txtH1Sunpou, txtH2Sunpou, txtSenAddWeight, txtSenKaku, txtAnzen1, txtAnzen2}
+        For Each box As TextBox In InputBoxes()
             box.Text = ""
         Next
         cmbTsutiSyurui.SelectedIndex = 0
