@@ -1,5 +1,6 @@
 Imports System.Diagnostics
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports ConcreteBlock
 Imports DataDynamics.ActiveReports.Document
 
@@ -43,8 +44,20 @@ Public Class ReportTests
         strip.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "PDFの保存").PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' The words of each page of a PDF with their boxes in points, as pdftotext -bbox places them,
+    ''' leaving out those under 8pt tall: the ², ³ and ° that the report sets into a gap of a line.
+    ''' </summary>
+    Private Shared Function PdfWords(ByVal file As String) As List(Of List(Of (Text As String, Box As Drawing.RectangleF)))
+        Dim xhtml As String = Process.Start(New ProcessStartInfo("pdftotext", "-bbox " & file & " -") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd()
+        Return xhtml.Split({"<page "}, StringSplitOptions.None).Skip(1).Select(
+            Function(page) Regex.Matches(page, "<word xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""([\d.]+)"">(.*?)</word>").Cast(Of Match)() _
+                .Select(Function(m) (Text:=m.Groups(5).Value, Box:=Drawing.RectangleF.FromLTRB(CSng(Val(m.Groups(1).Value)), CSng(Val(m.Groups(2).Value)), CSng(Val(m.Groups(3).Value)), CSng(Val(m.Groups(4).Value))))) _
+                .Where(Function(w) w.Box.Height >= 8).ToList()).ToList()
+    End Function
+
     <Fact>
-    Public Sub Print_PreviewShowsTheTwoPageReportInTf()
+    Public Sub Print_PreviewLaysOutTheTwoPageReportInTf()
         Preview(False, Sub(p)
                            Dim pages = p.Viewer1.Document.Pages
                            Assert.Equal(2, pages.Count)
@@ -53,14 +66,28 @@ Public Class ReportTests
                            Assert.Contains(New ActiveRptResult().DateTimeJpn(), first)
                            Assert.Contains("1000", first)
                            Assert.Contains("(kgf)", first)
-                           Assert.Contains("   = 2.300 × 1.00 × 1.00 × 0.30 = 0.690  (t)", first)
-                           Assert.Contains("0.690 ＋ 1.120 ＋ 0.400", first)
-                           Assert.Contains("0.710  (tf)", first)
                            Dim second = Texts(pages(1))
                            Assert.Contains("2.引揚力に対する検討", second)
+                           Assert.Contains("   = 2.300 × 1.00 × 1.00 × 0.30 = 0.690  (t)", second)
+                           Assert.Contains("0.690 ＋ 1.120 ＋ 0.400", second)
+                           Assert.Contains("0.710  (tf)", second)
                            Assert.Contains(" × 1.00 × 1.00 × 1.000 = 1.330  (tf)", second)
-                           Assert.Contains("2", second)
+                           Assert.Contains("sf1 ・・・・・・・・・・・", second)
+                           Assert.Equal(2, second.Where(Function(t) t = "OK。").Count())
                            Assert.Empty(Application.OpenForms.OfType(Of gyoumuKouzou.dlgWait)())
+
+                           ' Laid out, no text of a page stands on another.
+                           Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".pdf")
+                           Call New DataDynamics.ActiveReports.Export.Pdf.PdfExport().Export(p.Viewer1.Document, file)
+                           For Each words In PdfWords(file)
+                               For i As Integer = 0 To words.Count - 1
+                                   For j As Integer = i + 1 To words.Count - 1
+                                       Dim common = Drawing.RectangleF.Intersect(words(i).Box, words(j).Box)
+                                       Assert.False(common.Width > 0.5 AndAlso common.Height > 0.5, words(i).Text & " over " & words(j).Text)
+                                   Next
+                               Next
+                           Next
+                           IO.File.Delete(file)
                        End Sub)
     End Sub
 
