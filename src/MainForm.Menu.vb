@@ -114,8 +114,6 @@ Partial Public Class MainForm
         '単位変換電卓 (its FormClosing turns the item back on)
         tsmTaniTransCalc.Enabled = False
         Dim dlg As New dlgTaniChange
-        dlg.StartPosition = FormStartPosition.Manual
-        dlg.Location = New Point(Me.Right, Me.Top)
         dlg.Show(Me)
     End Sub
 

@@ -117,6 +117,7 @@ Public Class MenuTests
                    main.tsmTaniTransCalc.PerformClick()
                    Assert.False(main.tsmTaniTransCalc.Enabled)
                    Dim calc = Application.OpenForms.OfType(Of dlgTaniChange)().Single()
+                   Assert.True(Screen.FromControl(calc).WorkingArea.Contains(calc.Bounds), calc.Bounds.ToString())
                    calc.txtVal1.Text = "98.0665"
                    calc.cmb1.SelectedIndex = 1
                    calc.txtVal2.Text = "10"
