@@ -1018,9 +1018,9 @@ Partial Public Class ActiveRptResult
         Me.Label111.Left = 5.1875!
         Me.Label111.Name = "Label111"
         Me.Label111.Style = "ddo-char-set: 1; font-family: ＭＳ 明朝; "
-        Me.Label111.Text = "(45   ＋"
+        Me.Label111.Text = "(45   +"
         Me.Label111.Top = 15.59375!
-        Me.Label111.Width = 0.5625!
+        Me.Label111.Width = 0.5!
         '
         'Label50
         '
@@ -1087,7 +1087,7 @@ Partial Public Class ActiveRptResult
         'Label55
         '
         Me.Label55.Height = 0.1145833!
-        Me.Label55.Left = 2.125!
+        Me.Label55.Left = 2.145833!
         Me.Label55.Name = "Label55"
         Me.Label55.Style = "ddo-char-set: 1; font-size: 6pt; font-family: ＭＳ 明朝; "
         Me.Label55.Text = "2"
@@ -1097,7 +1097,7 @@ Partial Public Class ActiveRptResult
         'Label56
         '
         Me.Label56.Height = 0.1145833!
-        Me.Label56.Left = 2.46875!
+        Me.Label56.Left = 2.489583!
         Me.Label56.Name = "Label56"
         Me.Label56.Style = "ddo-char-set: 1; font-size: 6pt; font-family: ＭＳ 明朝; "
         Me.Label56.Text = "2"
@@ -1107,7 +1107,7 @@ Partial Public Class ActiveRptResult
         'Label57
         '
         Me.Label57.Height = 0.1145833!
-        Me.Label57.Left = 3.28125!
+        Me.Label57.Left = 3.302083!
         Me.Label57.Name = "Label57"
         Me.Label57.Style = "ddo-char-set: 1; font-size: 6pt; font-family: ＭＳ 明朝; "
         Me.Label57.Text = "2"
@@ -1117,35 +1117,35 @@ Partial Public Class ActiveRptResult
         'Line7
         '
         Me.Line7.Height = 0.0!
-        Me.Line7.Left = 3.71875!
+        Me.Line7.Left = 3.739583!
         Me.Line7.LineWeight = 1.0!
         Me.Line7.Name = "Line7"
         Me.Line7.Top = 14.95833!
-        Me.Line7.Width = 0.25!
-        Me.Line7.X1 = 3.71875!
-        Me.Line7.X2 = 3.96875!
+        Me.Line7.Width = 0.239584!
+        Me.Line7.X1 = 3.739583!
+        Me.Line7.X2 = 3.979167!
         Me.Line7.Y1 = 14.95833!
         Me.Line7.Y2 = 14.95833!
         '
         'Label58
         '
         Me.Label58.Height = 0.15625!
-        Me.Label58.Left = 3.71875!
+        Me.Label58.Left = 3.739583!
         Me.Label58.Name = "Label58"
         Me.Label58.Style = "ddo-char-set: 1; text-align: center; font-family: ＭＳ 明朝; "
         Me.Label58.Text = "φ"
         Me.Label58.Top = 14.8125!
-        Me.Label58.Width = 0.25!
+        Me.Label58.Width = 0.2395833!
         '
         'Label59
         '
         Me.Label59.Height = 0.1875!
-        Me.Label59.Left = 3.71875!
+        Me.Label59.Left = 3.739583!
         Me.Label59.Name = "Label59"
         Me.Label59.Style = "ddo-char-set: 1; text-align: center; font-family: ＭＳ 明朝; "
         Me.Label59.Text = "2"
         Me.Label59.Top = 14.96875!
-        Me.Label59.Width = 0.25!
+        Me.Label59.Width = 0.2395833!
         '
         'Label60
         '
@@ -1170,7 +1170,7 @@ Partial Public Class ActiveRptResult
         'Label62
         '
         Me.Label62.Height = 0.15625!
-        Me.Label62.Left = 4.375!
+        Me.Label62.Left = 4.395833!
         Me.Label62.Name = "Label62"
         Me.Label62.Style = "ddo-char-set: 1; text-align: center; font-family: ＭＳ 明朝; "
         Me.Label62.Text = "φ"
@@ -1180,13 +1180,13 @@ Partial Public Class ActiveRptResult
         'Line8
         '
         Me.Line8.Height = 0.0!
-        Me.Line8.Left = 4.375!
+        Me.Line8.Left = 4.395833!
         Me.Line8.LineWeight = 1.0!
         Me.Line8.Name = "Line8"
         Me.Line8.Top = 15.29167!
         Me.Line8.Width = 0.375!
-        Me.Line8.X1 = 4.375!
-        Me.Line8.X2 = 4.75!
+        Me.Line8.X1 = 4.395833!
+        Me.Line8.X2 = 4.770833!
         Me.Line8.Y1 = 15.29167!
         Me.Line8.Y2 = 15.29167!
         '
