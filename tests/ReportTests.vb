@@ -44,13 +44,17 @@ Public Class ReportTests
         strip.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "PDFの保存").PerformClick()
     End Sub
 
+    ''' <summary>What pdftotext prints when called with args and "-" (standard output) as the file to write.</summary>
+    Private Shared Function Pdftotext(ByVal args As String) As String
+        Return Process.Start(New ProcessStartInfo("pdftotext", args & " -") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd()
+    End Function
+
     ''' <summary>
     ''' The words of each page of a PDF with their boxes in points, as pdftotext -bbox places them,
     ''' leaving out those under 8pt tall: the ², ³ and ° that the report sets into a gap of a line.
     ''' </summary>
     Private Shared Function PdfWords(ByVal file As String) As List(Of List(Of (Text As String, Box As Drawing.RectangleF)))
-        Dim xhtml As String = Process.Start(New ProcessStartInfo("pdftotext", "-bbox " & file & " -") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd()
-        Return xhtml.Split({"<page "}, StringSplitOptions.None).Skip(1).Select(
+        Return Pdftotext("-bbox " & file).Split({"<page "}, StringSplitOptions.None).Skip(1).Select(
             Function(page) Regex.Matches(page, "<word xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""([\d.]+)"">(.*?)</word>").Cast(Of Match)() _
                 .Select(Function(m) (Text:=m.Groups(5).Value, Box:=Drawing.RectangleF.FromLTRB(CSng(Val(m.Groups(1).Value)), CSng(Val(m.Groups(2).Value)), CSng(Val(m.Groups(3).Value)), CSng(Val(m.Groups(4).Value))))) _
                 .Where(Function(w) w.Box.Height >= 8).ToList()).ToList()
@@ -142,7 +146,7 @@ Public Class ReportTests
                 End Sub,
                 Says(file & vbCrLf & "に保存しました。"))
         Assert.Equal("コンクリートブロック設計計算検討結果(" & Date.Today.ToString("yyyyMMdd") & ")", offered)
-        Dim text As String = Process.Start(New ProcessStartInfo("pdftotext", file & " -") With {.RedirectStandardOutput = True, .UseShellExecute = False}).StandardOutput.ReadToEnd()
+        Dim text As String = Pdftotext(file)
         Assert.Contains("テスト工事 柱書", text)
         Assert.Contains("2.引揚力に対する検討", text)
         Assert.Contains("0.690", text)
