@@ -355,7 +355,10 @@ Partial Public Class MainForm
                 txtH2Sunpou.Text = ""
             End If
         Else
-            If Check.CheckValueScope(txtTSunpou, "0.10", "5.00", False, True) = True Then
+            ' With h1 given, the upper bound is h1 to two places (at most 5.00), as the focus help
+            ' shows. When the focus moves on into h1, h1's own check refuses an h1 below t instead:
+            ' checking on both sides would send the focus back and forth without end.
+            If Check.CheckValueScope(txtTSunpou, "0.10", If(Me.ActiveControl Is txtH1Sunpou, "5.00", Format(Math.Min(CDec(txtH1Sunpou.Text), 5D), "#0.00")), False, True) = True Then
                 If txtTSunpou.Text = "" Then Exit Sub
                 txtTSunpou.Text = Format(MathSn.MyRoundDown(txtTSunpou.Text, 2, False, ""), "##0.00")
             Else

@@ -99,6 +99,15 @@ Public Class MainFormTests
         Assert.Equal("0.75", Ui.Get(Function() Box(main, "txtH2Sunpou").Text))
         ' With t given, h1 below t is refused.
         Enter(main, "txtH1Sunpou", "0.2", Says("0.50～6.00"))
+        ' With h1 given, t above h1 is refused; moving on into h1 leaves it to h1's check.
+        Enter(main, "txtH1Sunpou", "1.25")
+        Ui.Run(Sub()
+                   Box(main, "txtTSunpou").Focus()
+                   Box(main, "txtTSunpou").Text = "1.5"
+                   Box(main, "txtB1Sunpou").Focus()
+               End Sub, Says("0.10～1.25"))
+        Enter(main, "txtTSunpou", "1.5")
+        Enter(main, "txtH1Sunpou", "1.25", Says("1.50～6.00"))
     End Sub
 
     <Fact>
