@@ -84,9 +84,9 @@ Public Class dlgTaniChange
                     Exit Sub
                 End If
 
-                ' Index 1 divides by standard gravity 9.80665 in Decimal, e.g. 98.0665 / 9.80665 =
-                ' 10.
-                henkan1 = Decimal.Divide(Decimal.Parse(txtVal1.Text.ToString), Decimal.Parse("9.80665"))
+                ' Index 1 divides by 0.00980665 kN per kgf in Decimal, e.g. 98.0665 / 0.00980665 =
+                ' 10000.
+                henkan1 = Decimal.Divide(Decimal.Parse(txtVal1.Text.ToString), Decimal.Parse("0.00980665"))
 
                 txtChange1.Text = henkan1.ToString
             ElseIf cmb1.SelectedIndex = 2 Then
@@ -94,8 +94,8 @@ Public Class dlgTaniChange
                     Exit Sub
                 End If
 
-                ' Index 2 multiplies by 9.80665, e.g. 10 × 9.80665 = 98.0665.
-                henkan1 = Decimal.Multiply(Decimal.Parse(txtVal1.Text.ToString), Decimal.Parse("9.80665"))
+                ' Index 2 multiplies by 0.00980665, e.g. 1000 × 0.00980665 = 9.80665.
+                henkan1 = Decimal.Multiply(Decimal.Parse(txtVal1.Text.ToString), Decimal.Parse("0.00980665"))
 
                 txtChange1.Text = henkan1.ToString
             Else

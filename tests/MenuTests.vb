@@ -124,7 +124,7 @@ Public Class MenuTests
                    calc.cmb2.SelectedIndex = 2
                    calc.txtVal3.Text = "3"
                    calc.btmDo.PerformClick()
-                   Assert.Equal({"10", "98.06650", ""}, {calc.txtChange1.Text, calc.txtChange2.Text, calc.txtChange3.Text})
+                   Assert.Equal({"10000", "98.06650", ""}, {calc.txtChange1.Text, calc.txtChange2.Text, calc.txtChange3.Text})
                    calc.btnQuit.PerformClick()
                    Assert.True(main.tsmTaniTransCalc.Enabled)
                End Sub)
