@@ -93,8 +93,9 @@ Public Class CalculationResultForm
     '柱書テーブル作成
     Private Sub Chusyaku()
         ' The dialog is shown modally, so Chusyaku returns only after it closes.
-        Dim dlg As New dlgTyuusyaku()
-        dlg.ShowDialog()
+        Using dlg As New dlgTyuusyaku()
+            dlg.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
