@@ -70,9 +70,9 @@ Partial Class CalculationResultForm
         Me.Label12 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.lblConTeiko = New System.Windows.Forms.Label()
-        Me.lblMarutaKyoyouShiatsu = New System.Windows.Forms.Label()
-        Me.lblMarutaKyoyouSendan = New System.Windows.Forms.Label()
-        Me.lblMarutaKyoyouMage = New System.Windows.Forms.Label()
+        Me.lblConSyuteikouCaption = New System.Windows.Forms.Label()
+        Me.lblTsuchiAboveWeightCaption = New System.Windows.Forms.Label()
+        Me.lblConWholeWeightCaption = New System.Windows.Forms.Label()
         Me.lblSuiHasseiAnzen = New System.Windows.Forms.Label()
         Me.lblSuiheiAnzen = New System.Windows.Forms.Label()
         Me.btnPrint = New System.Windows.Forms.Button()
@@ -334,9 +334,9 @@ Partial Class CalculationResultForm
         Me.GroupBox1.Controls.Add(Me.lblConTeiko)
         Me.GroupBox1.Controls.Add(lblConAboveTsuchi)
         Me.GroupBox1.Controls.Add(lblConJyu)
-        Me.GroupBox1.Controls.Add(Me.lblMarutaKyoyouShiatsu)
-        Me.GroupBox1.Controls.Add(Me.lblMarutaKyoyouSendan)
-        Me.GroupBox1.Controls.Add(Me.lblMarutaKyoyouMage)
+        Me.GroupBox1.Controls.Add(Me.lblConSyuteikouCaption)
+        Me.GroupBox1.Controls.Add(Me.lblTsuchiAboveWeightCaption)
+        Me.GroupBox1.Controls.Add(Me.lblConWholeWeightCaption)
         Me.GroupBox1.Location = New System.Drawing.Point(51, 46)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(495, 194)
@@ -560,32 +560,32 @@ Partial Class CalculationResultForm
         lblConJyu.TabIndex = 31
         lblConJyu.Text = "[t]"
         '
-        'lblMarutaKyoyouShiatsu
+        'lblConSyuteikouCaption
         '
-        Me.lblMarutaKyoyouShiatsu.AutoSize = True
-        Me.lblMarutaKyoyouShiatsu.Location = New System.Drawing.Point(86, 69)
-        Me.lblMarutaKyoyouShiatsu.Name = "lblMarutaKyoyouShiatsu"
-        Me.lblMarutaKyoyouShiatsu.Size = New System.Drawing.Size(191, 12)
-        Me.lblMarutaKyoyouShiatsu.TabIndex = 28
-        Me.lblMarutaKyoyouShiatsu.Text = "コンクリートブロックの周面抵抗 "
+        Me.lblConSyuteikouCaption.AutoSize = True
+        Me.lblConSyuteikouCaption.Location = New System.Drawing.Point(86, 69)
+        Me.lblConSyuteikouCaption.Name = "lblConSyuteikouCaption"
+        Me.lblConSyuteikouCaption.Size = New System.Drawing.Size(191, 12)
+        Me.lblConSyuteikouCaption.TabIndex = 28
+        Me.lblConSyuteikouCaption.Text = "コンクリートブロックの周面抵抗 "
         '
-        'lblMarutaKyoyouSendan
+        'lblTsuchiAboveWeightCaption
         '
-        Me.lblMarutaKyoyouSendan.AutoSize = True
-        Me.lblMarutaKyoyouSendan.Location = New System.Drawing.Point(86, 46)
-        Me.lblMarutaKyoyouSendan.Name = "lblMarutaKyoyouSendan"
-        Me.lblMarutaKyoyouSendan.Size = New System.Drawing.Size(227, 12)
-        Me.lblMarutaKyoyouSendan.TabIndex = 29
-        Me.lblMarutaKyoyouSendan.Text = "コンクリートブロック上面の土の総重量 "
+        Me.lblTsuchiAboveWeightCaption.AutoSize = True
+        Me.lblTsuchiAboveWeightCaption.Location = New System.Drawing.Point(86, 46)
+        Me.lblTsuchiAboveWeightCaption.Name = "lblTsuchiAboveWeightCaption"
+        Me.lblTsuchiAboveWeightCaption.Size = New System.Drawing.Size(227, 12)
+        Me.lblTsuchiAboveWeightCaption.TabIndex = 29
+        Me.lblTsuchiAboveWeightCaption.Text = "コンクリートブロック上面の土の総重量 "
         '
-        'lblMarutaKyoyouMage
+        'lblConWholeWeightCaption
         '
-        Me.lblMarutaKyoyouMage.AutoSize = True
-        Me.lblMarutaKyoyouMage.Location = New System.Drawing.Point(86, 23)
-        Me.lblMarutaKyoyouMage.Name = "lblMarutaKyoyouMage"
-        Me.lblMarutaKyoyouMage.Size = New System.Drawing.Size(161, 12)
-        Me.lblMarutaKyoyouMage.TabIndex = 30
-        Me.lblMarutaKyoyouMage.Text = "コンクリートブロック総重量"
+        Me.lblConWholeWeightCaption.AutoSize = True
+        Me.lblConWholeWeightCaption.Location = New System.Drawing.Point(86, 23)
+        Me.lblConWholeWeightCaption.Name = "lblConWholeWeightCaption"
+        Me.lblConWholeWeightCaption.Size = New System.Drawing.Size(161, 12)
+        Me.lblConWholeWeightCaption.TabIndex = 30
+        Me.lblConWholeWeightCaption.Text = "コンクリートブロック総重量"
         '
         'lblSuiHasseiAnzen
         '
@@ -712,9 +712,9 @@ Partial Class CalculationResultForm
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents lblConTeiko As System.Windows.Forms.Label
-    Friend WithEvents lblMarutaKyoyouShiatsu As System.Windows.Forms.Label
-    Friend WithEvents lblMarutaKyoyouSendan As System.Windows.Forms.Label
-    Friend WithEvents lblMarutaKyoyouMage As System.Windows.Forms.Label
+    Friend WithEvents lblConSyuteikouCaption As System.Windows.Forms.Label
+    Friend WithEvents lblTsuchiAboveWeightCaption As System.Windows.Forms.Label
+    Friend WithEvents lblConWholeWeightCaption As System.Windows.Forms.Label
     Friend WithEvents lblConWholeWeight As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -18,17 +18,17 @@ Partial Class MainForm
     Friend WithEvents gpbPicture As System.Windows.Forms.GroupBox
     Friend WithEvents lblSankouzuFront As System.Windows.Forms.Label
     Friend WithEvents lblSankouzuSide As System.Windows.Forms.Label
-    Friend WithEvents gpbMokuzaiJyouken As System.Windows.Forms.GroupBox
+    Friend WithEvents gpbConSunpou As System.Windows.Forms.GroupBox
     Friend WithEvents lblB1 As System.Windows.Forms.Label
-    Friend WithEvents lblMarutaTyokkei As System.Windows.Forms.Label
+    Friend WithEvents lblB1Sunpou As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents lblB2 As System.Windows.Forms.Label
-    Friend WithEvents lblTaniJyuuryou As System.Windows.Forms.Label
+    Friend WithEvents lblTsuchinenG As System.Windows.Forms.Label
     Friend WithEvents lblUnitGNen As System.Windows.Forms.Label
     Friend WithEvents lblNaibuMasatsu As System.Windows.Forms.Label
-    Friend WithEvents lblHikiageYuukouKakudo As System.Windows.Forms.Label
-    Friend WithEvents ｌｂｌTsutiSyurui As System.Windows.Forms.Label
+    Friend WithEvents lblTsuMkaku As System.Windows.Forms.Label
+    Friend WithEvents lblTsuchinenM As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lblUnitMNen As System.Windows.Forms.Label

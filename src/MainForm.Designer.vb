@@ -27,7 +27,7 @@ Partial Public Class MainForm
         Me.pbxFront = New System.Windows.Forms.PictureBox
         Me.lblSankouzuFront = New System.Windows.Forms.Label
         Me.lblSankouzuSide = New System.Windows.Forms.Label
-        Me.gpbMokuzaiJyouken = New System.Windows.Forms.GroupBox
+        Me.gpbConSunpou = New System.Windows.Forms.GroupBox
         Me.txtH2Sunpou = New System.Windows.Forms.TextBox
         Me.lblh2 = New System.Windows.Forms.Label
         Me.Label48 = New System.Windows.Forms.Label
@@ -42,12 +42,12 @@ Partial Public Class MainForm
         Me.Label11 = New System.Windows.Forms.Label
         Me.txtB1Sunpou = New System.Windows.Forms.TextBox
         Me.lblB1 = New System.Windows.Forms.Label
-        Me.lblMarutaTyokkei = New System.Windows.Forms.Label
-        Me.lblTaniJyuuryou = New System.Windows.Forms.Label
+        Me.lblB1Sunpou = New System.Windows.Forms.Label
+        Me.lblTsuchinenG = New System.Windows.Forms.Label
         Me.lblUnitGNen = New System.Windows.Forms.Label
         Me.lblNaibuMasatsu = New System.Windows.Forms.Label
-        Me.lblHikiageYuukouKakudo = New System.Windows.Forms.Label
-        Me.ｌｂｌTsutiSyurui = New System.Windows.Forms.Label
+        Me.lblTsuMkaku = New System.Windows.Forms.Label
+        Me.lblTsuchinenM = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.lblUnitMNen = New System.Windows.Forms.Label
@@ -113,7 +113,7 @@ Partial Public Class MainForm
         CType(Me.pbxSide, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pbxFront, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.gpbMokuzaiJyouken.SuspendLayout()
+        Me.gpbConSunpou.SuspendLayout()
         Me.gpbDoshitsuJyouken.SuspendLayout()
         Me.gpbMessage.SuspendLayout()
         Me.gpbCalc.SuspendLayout()
@@ -337,30 +337,30 @@ Partial Public Class MainForm
         Me.lblSankouzuSide.TabIndex = 13
         Me.lblSankouzuSide.Text = "・側面図"
         '
-        'gpbMokuzaiJyouken
+        'gpbConSunpou
         '
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.txtH2Sunpou)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.lblh2)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.Label48)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.lblh1)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.txtTSunpou)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.Label33)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.lblt)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.txtH1Sunpou)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.Label15)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.lblB2)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.txtB2Sunpou)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.Label11)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.txtB1Sunpou)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.lblB1)
-        Me.gpbMokuzaiJyouken.Controls.Add(Me.lblMarutaTyokkei)
-        Me.gpbMokuzaiJyouken.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.gpbMokuzaiJyouken.Location = New System.Drawing.Point(278, 265)
-        Me.gpbMokuzaiJyouken.Name = "gpbMokuzaiJyouken"
-        Me.gpbMokuzaiJyouken.Size = New System.Drawing.Size(302, 188)
-        Me.gpbMokuzaiJyouken.TabIndex = 2
-        Me.gpbMokuzaiJyouken.TabStop = False
-        Me.gpbMokuzaiJyouken.Text = "コンクリートブロックの寸法"
+        Me.gpbConSunpou.Controls.Add(Me.txtH2Sunpou)
+        Me.gpbConSunpou.Controls.Add(Me.lblh2)
+        Me.gpbConSunpou.Controls.Add(Me.Label48)
+        Me.gpbConSunpou.Controls.Add(Me.lblh1)
+        Me.gpbConSunpou.Controls.Add(Me.txtTSunpou)
+        Me.gpbConSunpou.Controls.Add(Me.Label33)
+        Me.gpbConSunpou.Controls.Add(Me.lblt)
+        Me.gpbConSunpou.Controls.Add(Me.txtH1Sunpou)
+        Me.gpbConSunpou.Controls.Add(Me.Label15)
+        Me.gpbConSunpou.Controls.Add(Me.lblB2)
+        Me.gpbConSunpou.Controls.Add(Me.txtB2Sunpou)
+        Me.gpbConSunpou.Controls.Add(Me.Label11)
+        Me.gpbConSunpou.Controls.Add(Me.txtB1Sunpou)
+        Me.gpbConSunpou.Controls.Add(Me.lblB1)
+        Me.gpbConSunpou.Controls.Add(Me.lblB1Sunpou)
+        Me.gpbConSunpou.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.gpbConSunpou.Location = New System.Drawing.Point(278, 265)
+        Me.gpbConSunpou.Name = "gpbConSunpou"
+        Me.gpbConSunpou.Size = New System.Drawing.Size(302, 188)
+        Me.gpbConSunpou.TabIndex = 2
+        Me.gpbConSunpou.TabStop = False
+        Me.gpbConSunpou.Text = "コンクリートブロックの寸法"
         '
         'txtH2Sunpou
         '
@@ -498,24 +498,24 @@ Partial Public Class MainForm
         Me.lblB1.Text = "[m]"
         Me.lblB1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'lblMarutaTyokkei
+        'lblB1Sunpou
         '
-        Me.lblMarutaTyokkei.AutoSize = True
-        Me.lblMarutaTyokkei.Location = New System.Drawing.Point(6, 36)
-        Me.lblMarutaTyokkei.Name = "lblMarutaTyokkei"
-        Me.lblMarutaTyokkei.Size = New System.Drawing.Size(59, 12)
-        Me.lblMarutaTyokkei.TabIndex = 5
-        Me.lblMarutaTyokkei.Text = "寸法 B1　"
+        Me.lblB1Sunpou.AutoSize = True
+        Me.lblB1Sunpou.Location = New System.Drawing.Point(6, 36)
+        Me.lblB1Sunpou.Name = "lblB1Sunpou"
+        Me.lblB1Sunpou.Size = New System.Drawing.Size(59, 12)
+        Me.lblB1Sunpou.TabIndex = 5
+        Me.lblB1Sunpou.Text = "寸法 B1　"
         '
-        'lblTaniJyuuryou
+        'lblTsuchinenG
         '
-        Me.lblTaniJyuuryou.AutoSize = True
-        Me.lblTaniJyuuryou.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblTaniJyuuryou.Location = New System.Drawing.Point(6, 82)
-        Me.lblTaniJyuuryou.Name = "lblTaniJyuuryou"
-        Me.lblTaniJyuuryou.Size = New System.Drawing.Size(137, 12)
-        Me.lblTaniJyuuryou.TabIndex = 0
-        Me.lblTaniJyuuryou.Text = "土の粘着力(掘削後)  C2"
+        Me.lblTsuchinenG.AutoSize = True
+        Me.lblTsuchinenG.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblTsuchinenG.Location = New System.Drawing.Point(6, 82)
+        Me.lblTsuchinenG.Name = "lblTsuchinenG"
+        Me.lblTsuchinenG.Size = New System.Drawing.Size(137, 12)
+        Me.lblTsuchinenG.TabIndex = 0
+        Me.lblTsuchinenG.Text = "土の粘着力(掘削後)  C2"
         '
         'lblUnitGNen
         '
@@ -537,25 +537,25 @@ Partial Public Class MainForm
         Me.lblNaibuMasatsu.Text = "[  °]"
         Me.lblNaibuMasatsu.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
-        'lblHikiageYuukouKakudo
+        'lblTsuMkaku
         '
-        Me.lblHikiageYuukouKakudo.AutoSize = True
-        Me.lblHikiageYuukouKakudo.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblHikiageYuukouKakudo.Location = New System.Drawing.Point(6, 106)
-        Me.lblHikiageYuukouKakudo.Name = "lblHikiageYuukouKakudo"
-        Me.lblHikiageYuukouKakudo.Size = New System.Drawing.Size(107, 12)
-        Me.lblHikiageYuukouKakudo.TabIndex = 0
-        Me.lblHikiageYuukouKakudo.Text = "土の内部摩擦角 φ"
+        Me.lblTsuMkaku.AutoSize = True
+        Me.lblTsuMkaku.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblTsuMkaku.Location = New System.Drawing.Point(6, 106)
+        Me.lblTsuMkaku.Name = "lblTsuMkaku"
+        Me.lblTsuMkaku.Size = New System.Drawing.Size(107, 12)
+        Me.lblTsuMkaku.TabIndex = 0
+        Me.lblTsuMkaku.Text = "土の内部摩擦角 φ"
         '
-        'ｌｂｌTsutiSyurui
+        'lblTsuchinenM
         '
-        Me.ｌｂｌTsutiSyurui.AutoSize = True
-        Me.ｌｂｌTsutiSyurui.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ｌｂｌTsutiSyurui.Location = New System.Drawing.Point(6, 58)
-        Me.ｌｂｌTsutiSyurui.Name = "ｌｂｌTsutiSyurui"
-        Me.ｌｂｌTsutiSyurui.Size = New System.Drawing.Size(137, 12)
-        Me.ｌｂｌTsutiSyurui.TabIndex = 3
-        Me.ｌｂｌTsutiSyurui.Text = "土の粘着力(掘削前)　C1"
+        Me.lblTsuchinenM.AutoSize = True
+        Me.lblTsuchinenM.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblTsuchinenM.Location = New System.Drawing.Point(6, 58)
+        Me.lblTsuchinenM.Name = "lblTsuchinenM"
+        Me.lblTsuchinenM.Size = New System.Drawing.Size(137, 12)
+        Me.lblTsuchinenM.TabIndex = 3
+        Me.lblTsuchinenM.Text = "土の粘着力(掘削前)　C1"
         '
         'Label1
         '
@@ -625,11 +625,11 @@ Partial Public Class MainForm
         Me.gpbDoshitsuJyouken.Controls.Add(Me.lblUnitMNen)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.Label2)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.Label1)
-        Me.gpbDoshitsuJyouken.Controls.Add(Me.ｌｂｌTsutiSyurui)
-        Me.gpbDoshitsuJyouken.Controls.Add(Me.lblHikiageYuukouKakudo)
+        Me.gpbDoshitsuJyouken.Controls.Add(Me.lblTsuchinenM)
+        Me.gpbDoshitsuJyouken.Controls.Add(Me.lblTsuMkaku)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.lblNaibuMasatsu)
         Me.gpbDoshitsuJyouken.Controls.Add(Me.lblUnitGNen)
-        Me.gpbDoshitsuJyouken.Controls.Add(Me.lblTaniJyuuryou)
+        Me.gpbDoshitsuJyouken.Controls.Add(Me.lblTsuchinenG)
         Me.gpbDoshitsuJyouken.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.gpbDoshitsuJyouken.Location = New System.Drawing.Point(278, 75)
         Me.gpbDoshitsuJyouken.Name = "gpbDoshitsuJyouken"
@@ -1139,7 +1139,7 @@ Partial Public Class MainForm
         Me.Controls.Add(Me.gpbMessage)
         Me.Controls.Add(Me.gpbCalc)
         Me.Controls.Add(Me.Label23)
-        Me.Controls.Add(Me.gpbMokuzaiJyouken)
+        Me.Controls.Add(Me.gpbConSunpou)
         Me.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -1152,8 +1152,8 @@ Partial Public Class MainForm
         CType(Me.pbxSide, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pbxFront, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.gpbMokuzaiJyouken.ResumeLayout(False)
-        Me.gpbMokuzaiJyouken.PerformLayout()
+        Me.gpbConSunpou.ResumeLayout(False)
+        Me.gpbConSunpou.PerformLayout()
         Me.gpbDoshitsuJyouken.ResumeLayout(False)
         Me.gpbDoshitsuJyouken.PerformLayout()
         Me.gpbMessage.ResumeLayout(False)
