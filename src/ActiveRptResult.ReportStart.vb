@@ -9,7 +9,7 @@ Partial Public Class ActiveRptResult
     ''' and Ipbox, so all three must be set first. Branch 0 reads only row 0, and branch 1 mostly
     ''' row 1. Branch 1 therefore needs at least two rows, or the row lookup throws.
     ''' </summary>
-    Private Sub ActiveRepResult_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ActiveRptResult_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         ' Flag 1 prints SI units (kN) and flag 0 prints gravitational units (tf, kgf). Any other
         ' value skips both branches, and the unit and formula labels keep their design-time text.

@@ -35,7 +35,7 @@ Partial Public Class MainForm
             '計算データ入力(kgf)
             If rdoKgf.Checked = True Then
 
-                ' Column order matters. Angel1 and Angel2 read columns 9 and 8 by position, so
+                ' Column order matters. Angle1 and Angle2 read columns 9 and 8 by position, so
                 ' 取り付角 must stay the ninth column added and 摩擦角 the tenth.
                 tb.Columns.Add("Rc", GetType(Decimal))
                 tb.Rows(0)("Rc") = ToRoundDown(Decimal.Parse(txtConTaniWeight.Text), 3)
@@ -150,10 +150,10 @@ Partial Public Class MainForm
             End If
 
             'セメントブロック正面の受動土圧公式を計算
-            Dim Angel1 As Decimal = System.Convert.ToDecimal(((45 + (Integer.Parse(tb.Rows(0)(9)) / 2)) * 3.1415926535897936) / 180)
+            Dim Angle1 As Decimal = System.Convert.ToDecimal(((45 + (Integer.Parse(tb.Rows(0)(9)) / 2)) * 3.1415926535897936) / 180)
             ' Attachment angle θ in radians, read from column 8 (取り付角). θ=0 makes Tsinθ zero, and
             ' both ratios then divide by a Decimal zero, which raises DivideByZeroException.
-            Dim Angel2 As Decimal = System.Convert.ToDecimal((Integer.Parse(tb.Rows(0)(8)) * 3.14159265358979323846D) / 180)
+            Dim Angle2 As Decimal = System.Convert.ToDecimal((Integer.Parse(tb.Rows(0)(8)) * 3.14159265358979323846D) / 180)
 
             '1.重量
             tb.Columns.Add("Wc", GetType(Decimal))
@@ -175,8 +175,8 @@ Partial Public Class MainForm
 
             '3.突き刺し力の垂直力
             tb.Columns.Add("Tsinθ", GetType(Decimal))
-            tb.Rows(0)("Tsinθ") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(0)("荷重")) * Math.Sin(Angel2)), 2, MidpointRounding.AwayFromZero)
-            tb.Rows(1)("Tsinθ") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(1)("荷重")) * Math.Sin(Angel2)), 2, MidpointRounding.AwayFromZero)
+            tb.Rows(0)("Tsinθ") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(0)("荷重")) * Math.Sin(Angle2)), 2, MidpointRounding.AwayFromZero)
+            tb.Rows(1)("Tsinθ") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(1)("荷重")) * Math.Sin(Angle2)), 2, MidpointRounding.AwayFromZero)
 
             'Sf=(1+2+3)/3
             tb.Columns.Add("発生安全率", GetType(Decimal))
@@ -213,12 +213,12 @@ Partial Public Class MainForm
             End If
 
             'Pe 4.コンクリートブロック正面の受動土圧
-            '=1/2*Re*(H1^2-H2^2)*B2*(TAN(Angel1))^2+2*c1*B2*t*TAN(Angel1)
+            '=1/2*Re*(H1^2-H2^2)*B2*(TAN(Angle1))^2+2*c1*B2*t*TAN(Angle1)
             tb.Columns.Add("コンクリートブロック正面の受動土圧", GetType(Decimal))
             ' Example: Re=1.6, H1=1.0, H2=0.7, B2=1, φ=30, c1=0 gives 0.5×1.6×(1.0−0.49)×1×3 =
             ' 1.22.
-            tb.Rows(0)("コンクリートブロック正面の受動土圧") = Math.Round(CDec(System.Convert.ToDecimal((1 / 2) * Decimal.Parse(tb.Rows(0)("Re")) * ((Decimal.Parse(tb.Rows(0)("H1")) ^ 2) - (Decimal.Parse(tb.Rows(0)("H2")) ^ 2))) * Decimal.Parse(tb.Rows(0)("B2")) * (System.Math.Tan(Angel1) ^ 2) + (2 * Decimal.Parse(tb.Rows(0)("c1")) * Decimal.Parse(tb.Rows(0)("B2")) * Decimal.Parse(tb.Rows(0)("t"))) * System.Math.Tan(Angel1)), 2, MidpointRounding.AwayFromZero)
-            tb.Rows(1)("コンクリートブロック正面の受動土圧") = Math.Round(CDec(System.Convert.ToDecimal((1 / 2) * Decimal.Parse(tb.Rows(1)("Re")) * ((Decimal.Parse(tb.Rows(1)("H1")) ^ 2) - (Decimal.Parse(tb.Rows(1)("H2")) ^ 2))) * Decimal.Parse(tb.Rows(1)("B2")) * (System.Math.Tan(Angel1) ^ 2) + (2 * Decimal.Parse(tb.Rows(1)("c1")) * Decimal.Parse(tb.Rows(1)("B2")) * Decimal.Parse(tb.Rows(1)("t"))) * System.Math.Tan(Angel1)), 2, MidpointRounding.AwayFromZero)
+            tb.Rows(0)("コンクリートブロック正面の受動土圧") = Math.Round(CDec(System.Convert.ToDecimal((1 / 2) * Decimal.Parse(tb.Rows(0)("Re")) * ((Decimal.Parse(tb.Rows(0)("H1")) ^ 2) - (Decimal.Parse(tb.Rows(0)("H2")) ^ 2))) * Decimal.Parse(tb.Rows(0)("B2")) * (System.Math.Tan(Angle1) ^ 2) + (2 * Decimal.Parse(tb.Rows(0)("c1")) * Decimal.Parse(tb.Rows(0)("B2")) * Decimal.Parse(tb.Rows(0)("t"))) * System.Math.Tan(Angle1)), 2, MidpointRounding.AwayFromZero)
+            tb.Rows(1)("コンクリートブロック正面の受動土圧") = Math.Round(CDec(System.Convert.ToDecimal((1 / 2) * Decimal.Parse(tb.Rows(1)("Re")) * ((Decimal.Parse(tb.Rows(1)("H1")) ^ 2) - (Decimal.Parse(tb.Rows(1)("H2")) ^ 2))) * Decimal.Parse(tb.Rows(1)("B2")) * (System.Math.Tan(Angle1) ^ 2) + (2 * Decimal.Parse(tb.Rows(1)("c1")) * Decimal.Parse(tb.Rows(1)("B2")) * Decimal.Parse(tb.Rows(1)("t"))) * System.Math.Tan(Angle1)), 2, MidpointRounding.AwayFromZero)
 
             'Cf 5.コンクリートブロック底面の抵抗
             '=4/3*B1*B2*c2
@@ -227,12 +227,12 @@ Partial Public Class MainForm
             tb.Rows(1)("コンクリートブロック底面の抵抗") = Math.Round(System.Convert.ToDecimal((4 / 3) * Decimal.Parse(tb.Rows(1)("B1")) * Decimal.Parse(tb.Rows(1)("B2")) * Decimal.Parse(tb.Rows(1)("c2"))), 2, MidpointRounding.AwayFromZero)
 
             '6.荷重による水平力 横押し力:Rh
-            '= T * COS(Angel2)
+            '= T * COS(Angle2)
             tb.Columns.Add("荷重による水平力", GetType(Decimal))
             ' At θ=90, cos is about 6e-17, which rounds to 0 and makes the horizontal ratio
             ' division throw.
-            tb.Rows(0)("荷重による水平力") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(0)("荷重")) * Math.Cos(Angel2)), 2, MidpointRounding.AwayFromZero)
-            tb.Rows(1)("荷重による水平力") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(1)("荷重")) * Math.Cos(Angel2)), 2, MidpointRounding.AwayFromZero)
+            tb.Rows(0)("荷重による水平力") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(0)("荷重")) * Math.Cos(Angle2)), 2, MidpointRounding.AwayFromZero)
+            tb.Rows(1)("荷重による水平力") = Math.Round(System.Convert.ToDecimal(Decimal.Parse(tb.Rows(1)("荷重")) * Math.Cos(Angle2)), 2, MidpointRounding.AwayFromZero)
 
             '項数増加
             intGyo += 1
@@ -286,9 +286,9 @@ Partial Public Class MainForm
         End Try
 
         '開いているフォームがある場合は、それを閉じる
-        Dim openFrom As Form
-        For Each openFrom In OwnedForms
-            openFrom.Close()
+        Dim openForm As Form
+        For Each openForm In OwnedForms
+            openForm.Close()
         Next
 
         '計算表示フォームを表示する

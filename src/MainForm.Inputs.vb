@@ -134,7 +134,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub txtSenAddWeight_GotFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenAddWeight.GotFocus
+    Private Sub txtSenAddWeight_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenAddWeight.GotFocus
         lineCnt = 0
         line(lineCnt) = "　<<支線に加わる荷重>>"
         lineCnt = lineCnt + 1
@@ -144,7 +144,7 @@ Partial Public Class MainForm
         lineCnt = lineCnt + 1
         If rdoKgf.Checked Then
             ' kgf loads are whole numbers and kN loads carry two decimals, matching
-            ' txtSenAddWeight_LostFocus1.
+            ' txtSenAddWeight_LostFocus.
             line(lineCnt) = "  【入力可能範囲  100～99999】"
         ElseIf rdoKn.Checked Then
             line(lineCnt) = "　【入力可能範囲 1.00～999.00】"
@@ -163,7 +163,7 @@ Partial Public Class MainForm
         SyoumenT.ForeColor = Color.Blue
     End Sub
 
-    Private Sub txtSenKaku_GotFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenKaku.GotFocus
+    Private Sub txtSenKaku_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenKaku.GotFocus
         lineCnt = 0
         line(lineCnt) = "　<<支線の取り付角度>>"
         lineCnt = lineCnt + 1
@@ -297,7 +297,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub txtSenAddWeight_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenAddWeight.Leave
+    Private Sub txtSenAddWeight_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSenAddWeight.Leave
         If InputMojiCheck(txtSenAddWeight) = False Then Exit Sub
         If rdoKgf.Checked Then
             ' In kgf the load is only range-checked and its text is left as typed. kN loads are

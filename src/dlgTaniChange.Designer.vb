@@ -74,7 +74,7 @@ Partial Class dlgTaniChange
         Me.txtChange1 = New System.Windows.Forms.TextBox
         Me.txtVal1 = New System.Windows.Forms.TextBox
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel
-        Me.btmDo = New System.Windows.Forms.Button
+        Me.btnDo = New System.Windows.Forms.Button
         Me.btnQuit = New System.Windows.Forms.Button
         Me.GroupBox9 = New System.Windows.Forms.GroupBox
         Me.Label12 = New System.Windows.Forms.Label
@@ -637,7 +637,7 @@ Partial Class dlgTaniChange
         Me.TableLayoutPanel2.ColumnCount = 2
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel2.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
-        Me.TableLayoutPanel2.Controls.Add(Me.btmDo, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.btnDo, 0, 0)
         Me.TableLayoutPanel2.Controls.Add(Me.btnQuit, 1, 0)
         Me.TableLayoutPanel2.Location = New System.Drawing.Point(312, 314)
         Me.TableLayoutPanel2.Name = "TableLayoutPanel2"
@@ -646,14 +646,14 @@ Partial Class dlgTaniChange
         Me.TableLayoutPanel2.Size = New System.Drawing.Size(146, 27)
         Me.TableLayoutPanel2.TabIndex = 10
         '
-        'btmDo
+        'btnDo
         '
-        Me.btmDo.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.btmDo.Location = New System.Drawing.Point(3, 3)
-        Me.btmDo.Name = "btmDo"
-        Me.btmDo.Size = New System.Drawing.Size(67, 21)
-        Me.btmDo.TabIndex = 15
-        Me.btmDo.Text = "変換"
+        Me.btnDo.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.btnDo.Location = New System.Drawing.Point(3, 3)
+        Me.btnDo.Name = "btnDo"
+        Me.btnDo.Size = New System.Drawing.Size(67, 21)
+        Me.btnDo.TabIndex = 15
+        Me.btnDo.Text = "変換"
         '
         'btnQuit
         '
@@ -823,7 +823,7 @@ Partial Class dlgTaniChange
     Friend WithEvents txtChange1 As System.Windows.Forms.TextBox
     Friend WithEvents txtVal1 As System.Windows.Forms.TextBox
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents btmDo As System.Windows.Forms.Button
+    Friend WithEvents btnDo As System.Windows.Forms.Button
     Friend WithEvents btnQuit As System.Windows.Forms.Button
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents Label12 As System.Windows.Forms.Label

@@ -16,7 +16,7 @@ Public Class dlgTaniChange
         '-----画面起動時の初期表示
         With cmb1.Items
             ' Index 0 is the blank entry, which clears the result; index 1 divides and index 2
-            ' multiplies in btmDo_Click, so reordering these items reverses the conversion.
+            ' multiplies in btnDo_Click, so reordering these items reverses the conversion.
             .Add("")      '初期の空白項目
             .Add("kgf")
             .Add("KN")
@@ -66,7 +66,7 @@ Public Class dlgTaniChange
 
 #Region "変換"
 
-    Private Sub btmDo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btmDo.Click
+    Private Sub btnDo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDo.Click
 
         Dim henkan1 As Decimal                   '変換後
         Dim henkan2 As Decimal                   '変換後

@@ -123,7 +123,7 @@ Public Class MenuTests
                    calc.txtVal2.Text = "10"
                    calc.cmb2.SelectedIndex = 2
                    calc.txtVal3.Text = "3"
-                   calc.btmDo.PerformClick()
+                   calc.btnDo.PerformClick()
                    Assert.Equal({"10000", "98.06650", ""}, {calc.txtChange1.Text, calc.txtChange2.Text, calc.txtChange3.Text})
                    calc.btnQuit.PerformClick()
                    Assert.True(main.tsmTaniTransCalc.Enabled)
