@@ -25,10 +25,8 @@ Partial Public Class ActiveRptResult
             rptETani.Text = "(kN)"
             rptTaniR2.Text = "(kN)"
 
-            ' Column 7 is read by position, not by name, so reordering the table's columns
-            ' silently changes which value is printed as the load T. Decimal.Parse throws on an
-            ' empty or non-numeric cell.
-            rptKajyuT.Text = Format(Decimal.Parse(tb.Rows(1).Item(7)), "#####0.00").ToString
+            ' Decimal.Parse throws on an empty or non-numeric cell.
+            rptKajyuT.Text = Format(Decimal.Parse(tb.Rows(1)("荷重")), "#####0.00")
 
             rptC1.Text = String.Format("{0:####0.00}", tb.Rows(1)("c1"))
             rptC2.Text = String.Format("{0:####0.00}", tb.Rows(1)("c2"))
@@ -124,7 +122,7 @@ Partial Public Class ActiveRptResult
 
             ' The load is stored in tf and printed in kgf, so 1.25 tf prints as 1250. The
             ' "######0" format rounds it to a whole number.
-            rptKajyuT.Text = String.Format("{0:######0}", CDec(tb.Rows(0).Item(7)) * 1000)
+            rptKajyuT.Text = String.Format("{0:######0}", CDec(tb.Rows(0)("荷重")) * 1000)
             rptC1.Text = String.Format("{0:####0.000}", tb.Rows(0)("c1"))
             rptC2.Text = String.Format("{0:####0.000}", tb.Rows(0)("c2"))
             rptγe.Text = String.Format("{0:####0.000}", tb.Rows(0)("Re"))

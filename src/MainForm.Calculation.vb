@@ -35,8 +35,6 @@ Partial Public Class MainForm
             '計算データ入力(kgf)
             If rdoKgf.Checked = True Then
 
-                ' Column order matters. Angle1 and Angle2 read columns 9 and 8 by position, so
-                ' 取り付角 must stay the ninth column added and 摩擦角 the tenth.
                 tb.Columns.Add("Rc", GetType(Decimal))
                 tb.Rows(0)("Rc") = ToRoundDown(Decimal.Parse(txtConTaniWeight.Text), 3)
                 ' In kgf mode the entered value is the kgf figure, and row 1 multiplies it by
@@ -150,10 +148,10 @@ Partial Public Class MainForm
             End If
 
             'セメントブロック正面の受動土圧公式を計算
-            Dim Angle1 As Decimal = System.Convert.ToDecimal(((45 + (Integer.Parse(tb.Rows(0)(9)) / 2)) * 3.1415926535897936) / 180)
-            ' Attachment angle θ in radians, read from column 8 (取り付角). θ=0 makes Tsinθ zero, and
+            Dim Angle1 As Decimal = System.Convert.ToDecimal(((45 + (Integer.Parse(tb.Rows(0)("摩擦角")) / 2)) * 3.1415926535897936) / 180)
+            ' Attachment angle θ in radians, read from 取り付角. θ=0 makes Tsinθ zero, and
             ' both ratios then divide by a Decimal zero, which raises DivideByZeroException.
-            Dim Angle2 As Decimal = System.Convert.ToDecimal((Integer.Parse(tb.Rows(0)(8)) * 3.14159265358979323846D) / 180)
+            Dim Angle2 As Decimal = System.Convert.ToDecimal((Integer.Parse(tb.Rows(0)("取り付角")) * 3.14159265358979323846D) / 180)
 
             '1.重量
             tb.Columns.Add("Wc", GetType(Decimal))

@@ -416,13 +416,12 @@ Partial Public Class MainForm
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         flag = True
         Me.Icon = My.Resources.icon
-        Dim my1 = My.Settings
 
-        tsmSankouRendou.Checked = my1.SankouchiRendou
-        tsmAutoSaveSetting.Checked = my1.AutoSave
+        tsmSankouRendou.Checked = My.Settings.SankouchiRendou
+        tsmAutoSaveSetting.Checked = My.Settings.AutoSave
         ' The setting records whether kN was active. The menu item is labelled with the other unit
         ' system because it switches to that one. Tag holds the same state as Checked.
-        If my1.tsmTaniTrans = True Then
+        If My.Settings.tsmTaniTrans = True Then
             tsmTaniTrans.Text = "MKS単位系 [ kgf ]に切替"
             rdoKn.Checked = True
             rdoKn.Tag = True
